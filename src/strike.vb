@@ -102,7 +102,7 @@ Public Class strike
                 b = mato8.Top - 2
                 Label2.Text = 4
             ElseIf y2 >= bo.Height * 11 / 24 And y2 < bo.Height * 13 / 24 Then
-                b = mato5.Top - mato5.Top / 2
+                b = mato5.Top + mato5.Height / 2
                 Label2.Text = 5
             ElseIf y2 >= bo.Height * 13 / 24 And y2 < bo.Height * 16 / 24 Then
                 b = mato5.Top - 2

@@ -62,7 +62,7 @@ Public Class strike
             bat.Visible = True
             Timer1.Enabled = False
             Timer2.Enabled = True
-            bat.Left = x1 - ((bat.Left * 2) / 5)
+            bat.Left = x1 - ((bat.Width * 2) / 5)
             bat.Top = y1 - (bat.Height / 2)
             ' The click's x inside the ball is split into nine columns in 24ths of the ball width,
             ' with widths 3,2,3,3,2,3,3,2,3. For a 48 px ball, column 5 is 22 ≤ x2 < 26. If no
@@ -488,8 +488,9 @@ Public Class strike
     Private Sub se_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles se.Click
         Dim j, A3, A4, i, k As Integer
         Dim objMciCmd As String
-        ' The previous track is closed so MySound can be reopened with a newly chosen file.
+        ' The previous track and the perfect tune My05 are closed so both aliases can be opened again.
         mciSendString("close MySound", "", 0, 0)
+        mciSendString("close My05", "", 0, 0)
         Randomize()
         k = Int(5 * Rnd())
         Select Case k

@@ -226,7 +226,7 @@ Public Class strike
     End Sub
 
     Private Sub go_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles go.Click
-        Dim kazu, kazu2 As Double
+        Dim kazu As Double
         bo.Visible = True
         keka.Visible = False
         go.Visible = False
@@ -272,7 +272,7 @@ Public Class strike
         ' Every still-visible target whose box overlaps the ball counts. One swing can therefore
         ' clear several targets.
         Dim n As Integer = 1
-        Dim objMciCmd, objMciCmd2, objMciCmd3 As String
+        Dim objMciCmd, objMciCmd2 As String
         Do
             If bo.Left > Me.Controls("mato" & n).Left - bo.Width And bo.Left < Me.Controls("mato" & n).Left + Me.Controls("mato" & n).Width And bo.Top > Me.Controls("mato" & n).Top - bo.Height And bo.Top < Me.Controls("mato" & n).Top + Me.Controls("mato" & n).Height And Me.Controls("mato" & n).Visible = True Then
                 Me.Controls("mato" & n).Visible = False
@@ -442,7 +442,7 @@ Public Class strike
     End Sub
 
     Private Sub mt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles mt.TextChanged
-        Dim objMciCmd, objMciCmd2 As String
+        Dim objMciCmd As String
         If mt.Text = 9 Then
             ' se.Visible is read before it is set True just below, which is how a first-stage
             ' clear is told apart from a perfect second stage.
@@ -486,7 +486,7 @@ Public Class strike
     End Sub
 
     Private Sub se_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles se.Click
-        Dim j, A3, A4, i, k As Integer
+        Dim j, A3, i, k As Integer
         Dim objMciCmd As String
         ' The previous track and the perfect tune My05 are closed so both aliases can be opened again.
         mciSendString("close MySound", "", 0, 0)

@@ -226,7 +226,6 @@ Public Class strike
     End Sub
 
     Private Sub go_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles go.Click
-        Dim kazu As Double
         bo.Visible = True
         keka.Visible = False
         go.Visible = False
@@ -248,8 +247,7 @@ Public Class strike
         ' gets a smaller y, so the ball shrinks less on its way back. For example, x = 12 gives y
         ' = 4.
         x = (Int(13 * Rnd())) + z
-        kazu = x
-        Select Case kazu
+        Select Case x
             Case 5 To 7
                 y = 6
             Case 8 To 10
